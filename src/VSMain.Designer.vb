@@ -68,7 +68,7 @@ Partial Class VSMain
         Me.CircularFailureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TranslationalFailureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UserDefinedFailureToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DirectSlideOverFabricToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripSeparator()
         Me.UnreinforcedSRWallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReinforcedSRWallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -374,7 +374,7 @@ Partial Class VSMain
         '
         'AnalysisToolStripMenuItem
         '
-        Me.AnalysisToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CircularFailureToolStripMenuItem, Me.TranslationalFailureToolStripMenuItem, Me.UserDefinedFailureToolStripMenuItem, Me.DToolStripMenuItem, Me.ToolStripMenuItem8, Me.UnreinforcedSRWallToolStripMenuItem, Me.ReinforcedSRWallToolStripMenuItem, Me.ToolStripMenuItem9, Me.ShoringDesignToolStripMenuItem, Me.ToolStripMenuItem10, Me.SeepageAnalysisToolStripMenuItem})
+        Me.AnalysisToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CircularFailureToolStripMenuItem, Me.TranslationalFailureToolStripMenuItem, Me.UserDefinedFailureToolStripMenuItem, Me.DirectSlideOverFabricToolStripMenuItem, Me.ToolStripMenuItem8, Me.UnreinforcedSRWallToolStripMenuItem, Me.ReinforcedSRWallToolStripMenuItem, Me.ToolStripMenuItem9, Me.ShoringDesignToolStripMenuItem, Me.ToolStripMenuItem10, Me.SeepageAnalysisToolStripMenuItem})
         Me.AnalysisToolStripMenuItem.Name = "AnalysisToolStripMenuItem"
         Me.AnalysisToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
         Me.AnalysisToolStripMenuItem.Text = "&Analysis"
@@ -397,11 +397,11 @@ Partial Class VSMain
         Me.UserDefinedFailureToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.UserDefinedFailureToolStripMenuItem.Text = "&User Defined Failure"
         '
-        'DToolStripMenuItem
+        'DirectSlideOverFabricToolStripMenuItem
         '
-        Me.DToolStripMenuItem.Name = "DToolStripMenuItem"
-        Me.DToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
-        Me.DToolStripMenuItem.Text = "&Direct Slide Over Fabric"
+        Me.DirectSlideOverFabricToolStripMenuItem.Name = "DirectSlideOverFabricToolStripMenuItem"
+        Me.DirectSlideOverFabricToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.DirectSlideOverFabricToolStripMenuItem.Text = "&Direct Slide Over Fabric"
         '
         'ToolStripMenuItem8
         '
@@ -849,7 +849,7 @@ Partial Class VSMain
     Friend WithEvents CircularFailureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TranslationalFailureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UserDefinedFailureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DirectSlideOverFabricToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents UnreinforcedSRWallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReinforcedSRWallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
