@@ -56,7 +56,7 @@ Partial Class VSMain
         Me.LimitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UnboundedNailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BondedNailStripToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GeoFabricToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SRWallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShoringPileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripSeparator()
@@ -278,7 +278,7 @@ Partial Class VSMain
         '
         'ProfileToolStripMenuItem
         '
-        Me.ProfileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectorToolStripMenuItem, Me.LineToolStripMenuItem, Me.WaterToolStripMenuItem, Me.LoadToolStripMenuItem, Me.LimitToolStripMenuItem, Me.UnboundedNailToolStripMenuItem, Me.BondedNailStripToolStripMenuItem, Me.ToolStripMenuItem6, Me.SRWallToolStripMenuItem, Me.ShoringPileToolStripMenuItem, Me.ToolStripMenuItem7, Me.GeoFabricArrayToolStripMenuItem, Me.NailArrayToolStripMenuItem, Me.QuickSlopeGeneratorToolStripMenuItem, Me.WallProfileGeneratorToolStripMenuItem})
+        Me.ProfileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectorToolStripMenuItem, Me.LineToolStripMenuItem, Me.WaterToolStripMenuItem, Me.LoadToolStripMenuItem, Me.LimitToolStripMenuItem, Me.UnboundedNailToolStripMenuItem, Me.BondedNailStripToolStripMenuItem, Me.GeoFabricToolStripMenuItem, Me.SRWallToolStripMenuItem, Me.ShoringPileToolStripMenuItem, Me.ToolStripMenuItem7, Me.GeoFabricArrayToolStripMenuItem, Me.NailArrayToolStripMenuItem, Me.QuickSlopeGeneratorToolStripMenuItem, Me.WallProfileGeneratorToolStripMenuItem})
         Me.ProfileToolStripMenuItem.Name = "ProfileToolStripMenuItem"
         Me.ProfileToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.ProfileToolStripMenuItem.Text = "&Profile"
@@ -325,11 +325,11 @@ Partial Class VSMain
         Me.BondedNailStripToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
         Me.BondedNailStripToolStripMenuItem.Text = "&Bonded Nail/Strip"
         '
-        'ToolStripMenuItem6
+        'GeoFabricToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(192, 22)
-        Me.ToolStripMenuItem6.Text = "&Geo-Fabric"
+        Me.GeoFabricToolStripMenuItem.Name = "GeoFabricToolStripMenuItem"
+        Me.GeoFabricToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.GeoFabricToolStripMenuItem.Text = "&Geo-Fabric"
         '
         'SRWallToolStripMenuItem
         '
@@ -837,7 +837,7 @@ Partial Class VSMain
     Friend WithEvents LimitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnboundedNailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BondedNailStripToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GeoFabricToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SRWallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShoringPileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
