@@ -54,7 +54,7 @@ Partial Class VSMain
         Me.WaterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LimitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UnboundedNailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UnbondedNailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BondedNailStripToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GeoFabricToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SRWallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -278,7 +278,7 @@ Partial Class VSMain
         '
         'ProfileToolStripMenuItem
         '
-        Me.ProfileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectorToolStripMenuItem, Me.LineToolStripMenuItem, Me.WaterToolStripMenuItem, Me.LoadToolStripMenuItem, Me.LimitToolStripMenuItem, Me.UnboundedNailToolStripMenuItem, Me.BondedNailStripToolStripMenuItem, Me.GeoFabricToolStripMenuItem, Me.SRWallToolStripMenuItem, Me.ShoringPileToolStripMenuItem, Me.ToolStripMenuItem7, Me.GeoFabricArrayToolStripMenuItem, Me.NailArrayToolStripMenuItem, Me.QuickSlopeGeneratorToolStripMenuItem, Me.WallProfileGeneratorToolStripMenuItem})
+        Me.ProfileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectorToolStripMenuItem, Me.LineToolStripMenuItem, Me.WaterToolStripMenuItem, Me.LoadToolStripMenuItem, Me.LimitToolStripMenuItem, Me.UnbondedNailToolStripMenuItem, Me.BondedNailStripToolStripMenuItem, Me.GeoFabricToolStripMenuItem, Me.SRWallToolStripMenuItem, Me.ShoringPileToolStripMenuItem, Me.ToolStripMenuItem7, Me.GeoFabricArrayToolStripMenuItem, Me.NailArrayToolStripMenuItem, Me.QuickSlopeGeneratorToolStripMenuItem, Me.WallProfileGeneratorToolStripMenuItem})
         Me.ProfileToolStripMenuItem.Name = "ProfileToolStripMenuItem"
         Me.ProfileToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.ProfileToolStripMenuItem.Text = "&Profile"
@@ -313,11 +313,11 @@ Partial Class VSMain
         Me.LimitToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
         Me.LimitToolStripMenuItem.Text = "L&imit"
         '
-        'UnboundedNailToolStripMenuItem
+        'UnbondedNailToolStripMenuItem
         '
-        Me.UnboundedNailToolStripMenuItem.Name = "UnboundedNailToolStripMenuItem"
-        Me.UnboundedNailToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
-        Me.UnboundedNailToolStripMenuItem.Text = "&Unbonded Nail"
+        Me.UnbondedNailToolStripMenuItem.Name = "UnbondedNailToolStripMenuItem"
+        Me.UnbondedNailToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.UnbondedNailToolStripMenuItem.Text = "&Unbonded Nail"
         '
         'BondedNailStripToolStripMenuItem
         '
@@ -835,7 +835,7 @@ Partial Class VSMain
     Friend WithEvents WaterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LimitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UnboundedNailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnbondedNailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BondedNailStripToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GeoFabricToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SRWallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

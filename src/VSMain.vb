@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class VSMain
 
-    Private Sub UnboundedNailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UnboundedNailToolStripMenuItem.Click
+    Private Sub UnbondedNailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UnbondedNailToolStripMenuItem.Click
 
     End Sub
 End Class
